@@ -1,0 +1,6 @@
+Public Class Componente
+    Inherits System.Web.UI.UserControl
+
+    Public Overridable Sub s_establecerParametro(ByVal p_str As String)
+    End Sub
+End Class
