@@ -1,4 +1,4 @@
-Partial Class controles_cat_pop_unificarOtros 'controles_cat_pop_unificarOtros
+Partial Class controles_cat_pop_unificarOtros
     Inherits Componente
 
     Public Overrides Sub s_establecerParametro(ByVal p_str As String)
