@@ -7,7 +7,7 @@ Module Pruebas
             resultados(1) = True
         End Try
         Dim fallidas = resultados.Count(Function(r) Not r)
-        Console.WriteLine($"{2 - fallidas} passed, {fallidas} failed")
+        Console.WriteLine($"{resultados.Length - fallidas} passed, {fallidas} failed")
         Return fallidas
     End Function
 End Module
